@@ -49,3 +49,16 @@ Namespace My
         End Property
     End Class
 End Namespace
+
+Namespace My
+
+    <Global.Microsoft.VisualBasic.HideModuleNameAttribute()> _
+    Friend Module MySettingsProperty
+
+        Friend ReadOnly Property Settings() As Global.Solving_sudoku.My.MySettings
+            Get
+                Return Global.Solving_sudoku.My.MySettings.Default
+            End Get
+        End Property
+    End Module
+End Namespace
