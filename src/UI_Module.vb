@@ -271,7 +271,7 @@ Module UI_Module
             ' Every open cell in the row that does not list the digit as impossible is filled, not
             ' just the first.
             If (c(subGridNumber, j).hasImpossible(possibility) = False) Then
-                MessageBox.Show("colomn " & subGridNumber.ToString & " needs " & possibility.ToString & " at cell ( " & subGridNumber.ToString & j.ToString)
+                MessageBox.Show("row " & subGridNumber.ToString & " needs " & possibility.ToString & " at cell ( " & subGridNumber.ToString & j.ToString)
                 ' Here the grid value is written before the cell object, which is the reverse of
                 ' the block version. Nothing in this routine depends on that order.
                 Form1.sudokuGrid.Values(subGridNumber, j) = possibility
