@@ -4,6 +4,20 @@ Public Class Form1
 
     Private Sub Form1_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         creatArrayReferece(txtBox)
+        For Each box In txtBox
+            AddHandler box.Click, AddressOf txtBox_Click
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Shows the clicked box's cell details, from the digits in the grid now.
+    ''' </summary>
+    Private Sub txtBox_Click(sender As Object, e As EventArgs)
+        For i = 0 To 8
+            For j = 0 To 8
+                If txtBox(i, j) Is sender Then showCellDetails(i, j, readCells())
+            Next
+        Next
     End Sub
 
     ''' <summary>

@@ -1,3 +1,4 @@
+Imports System.Reflection
 Imports Xunit
 
 Public Class Form1Tests
@@ -43,5 +44,21 @@ Public Class Form1Tests
             Assert.Equal(solution(i), form.txtBox(i \ 9, i Mod 9).Text)
             Assert.Equal(puzzle(i) = "0"c, form.txtBox(i \ 9, i Mod 9).ForeColor = Color.Red)
         Next
+    End Sub
+
+    <Fact>
+    Public Sub ClickingABoxShowsItsPositionAndTheDigitsItRulesOut()
+        Dim form = Solving_sudoku.My.Forms.Form1
+        form.Show()
+        For Each box In form.txtBox
+            box.Text = ""
+        Next
+        form.TextBox40.Text = "1" ' row 4
+        form.TextBox07.Text = "2" ' column 7
+        form.TextBox38.Text = "3" ' box 5
+        form.TextBox00.Text = "4" ' none of them
+        GetType(Control).GetMethod("OnClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form.TextBox47, {EventArgs.Empty})
+        Assert.Equal("cell Position: (4 , 7)", form.cellP.Text)
+        Assert.Equal("cell impossibles: 123000000", form.cellIm.Text)
     End Sub
 End Class
