@@ -323,7 +323,7 @@ Public Class Cell
         ElseIf CellRow <= 2 And CellCol <= 5 Then
             Return 1
 
-        ElseIf CellRow <= 2 And intCellCol <= 8 Then
+        ElseIf CellRow <= 2 And CellCol <= 8 Then
             Return 2
 
         ElseIf CellRow <= 5 And CellCol <= 2 Then
