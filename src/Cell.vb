@@ -86,8 +86,8 @@ Public Class Cell
         ' A filled square has no candidates left, so every digit is marked regardless of what the
         ' row contains.
         If intCellValue <> 0 Then
-            For intlength As Integer = 0 To 8
-                intImpossibles(intlength) = intlength + 1
+            For index As Integer = 0 To 8
+                intImpossibles(index) = index + 1
             Next
 
         Else
@@ -108,8 +108,8 @@ Public Class Cell
     Private Sub getImpossibles_verticalSubGrid(ByVal Grid(,) As Short)
 
         If intCellValue <> 0 Then
-            For intlength As Integer = 0 To 8
-                intImpossibles(intlength) = intlength + 1
+            For index As Integer = 0 To 8
+                intImpossibles(index) = index + 1
             Next
 
         Else
@@ -136,8 +136,8 @@ Public Class Cell
             Case 0
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
@@ -156,8 +156,8 @@ Public Class Cell
             Case 1
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
@@ -176,8 +176,8 @@ Public Class Cell
             Case 2
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
@@ -196,8 +196,8 @@ Public Class Cell
             Case 3
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
@@ -215,8 +215,8 @@ Public Class Cell
             Case 4
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
@@ -234,8 +234,8 @@ Public Class Cell
             Case 5
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
@@ -254,8 +254,8 @@ Public Class Cell
             Case 6
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
@@ -273,8 +273,8 @@ Public Class Cell
             Case 7
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
@@ -292,8 +292,8 @@ Public Class Cell
             Case 8
 
                 If intCellValue <> 0 Then
-                    For intlength As Integer = 0 To 8
-                        intImpossibles(intlength) = intlength + 1
+                    For index As Integer = 0 To 8
+                        intImpossibles(index) = index + 1
                     Next
 
                 Else
