@@ -220,12 +220,12 @@ Public Class SubGrid
     ''' grids. A type other than "h", "v" or "s" leaves the array untouched without any message.
     ''' </summary>
     Sub getDefaultValues(ByVal Grid(,) As Short)
-        If (strSubGridType = "h") = True Then
-            Call getDefaultValues_horiozontalSubGrid(Grid)
-        ElseIf (strSubGridType = "v") = True Then
-            Call getDefaultValues_verticalSubGrid(Grid)
-        ElseIf (strSubGridType = "s") = True Then
-            Call getDefaultValues_squareSubGrid(Grid)
+        If strSubGridType = "h" Then
+            getDefaultValues_horiozontalSubGrid(Grid)
+        ElseIf strSubGridType = "v" Then
+            getDefaultValues_verticalSubGrid(Grid)
+        ElseIf strSubGridType = "s" Then
+            getDefaultValues_squareSubGrid(Grid)
         End If
 
 
