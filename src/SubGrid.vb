@@ -15,11 +15,9 @@ Public Class SubGrid
     Public Sub New(type As String, ByVal subGridNumber As Short)
         intsubGridNumber = subGridNumber
         strSubGridType = type
-        With Me
-            ' The array declared above has ten slots, but this replaces it with nine. Slot k-1
-            ' stands for digit k, so only digits 1 to 9 fit.
-            .intDefaultvalues = New Short() {0, 0, 0, 0, 0, 0, 0, 0, 0}
-        End With
+        ' The array declared above has ten slots, but this replaces it with nine. Slot k-1
+        ' stands for digit k, so only digits 1 to 9 fit.
+        intDefaultvalues = New Short() {0, 0, 0, 0, 0, 0, 0, 0, 0}
     End Sub
     Private Function occuranceOfImpossible_horizontalSubGrid(ByVal i As Short, cell(,) As Cell)
 
