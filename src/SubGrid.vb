@@ -19,7 +19,7 @@ Public Class SubGrid
         ' stands for digit k, so only digits 1 to 9 fit.
         intDefaultvalues = New Short() {0, 0, 0, 0, 0, 0, 0, 0, 0}
     End Sub
-    Private Function occuranceOfImpossible_horizontalSubGrid(ByVal i As Short, cell(,) As Cell)
+    Private Function occuranceOfImpossible_horizontalSubGrid(ByVal i As Short, cell(,) As Cell) As Short
 
         Dim count As Short = 0
         For j As Short = 0 To 8
@@ -29,7 +29,7 @@ Public Class SubGrid
         Return count
 
     End Function
-    Private Function occuranceOfImpossible_verticalSubGrid(ByVal i As Short, cell(,) As Cell)
+    Private Function occuranceOfImpossible_verticalSubGrid(ByVal i As Short, cell(,) As Cell) As Short
         Dim count As Short = 0
         For j As Short = 0 To 8
             If cell(j, intsubGridNumber).intImpossibles.Contains(i) = True Then count += 1
@@ -42,7 +42,7 @@ Public Class SubGrid
     ''' Uses the same box numbering as getDefaultValues_squareSubGrid. A number outside 0 to 8
     ''' matches no case and returns 0.
     ''' </summary>
-    Private Function occuranceOfImpossible_SquareSubGrid(ByVal i As Short, cell(,) As Cell)
+    Private Function occuranceOfImpossible_SquareSubGrid(ByVal i As Short, cell(,) As Cell) As Short
         Dim count As Short = 0
         Select Case Me.intsubGridNumber
             Case 0
